@@ -73,13 +73,9 @@ Public Class GameTests
     <Fact>
     Public Sub CountdownStartsOnTheFirstClickAndTicksEvery100ms()
         Using game = NewGame()
-            Dim until = Now.AddSeconds(1)
-            Do While Now < until
-                Application.DoEvents()
-            Loop
-            Assert.Equal("200", TextOf(game, "Label5"))
+            Assert.False(game.Timer1.Enabled)
             Click(game, "Button6")
-            until = Now.AddSeconds(1)
+            Dim until = Now.AddSeconds(1)
             Do While Now < until
                 Application.DoEvents()
             Loop
