@@ -1,13 +1,16 @@
 Public Class GameTests
     Const Open = "（´∀｀）ぬるぽ"
     Const Triple = " 　／■＼　  （´∀｀）"
-    ReadOnly Grid As String() = Enumerable.Range(1, 9).Select(Function(n) "Button" & n).ToArray()
 
     Private Function NewGame() As ぬるぽ叩き
         Dim game As New ぬるぽ叩き()
         game.Show()
         Return game
     End Function
+
+    Private Sub AssertGridReopened(game As Form)
+        Assert.All(Grid, Sub(name) Assert.Equal(Open, TextOf(game, name)))
+    End Sub
 
     <Fact>
     Public Sub StartOpensTheGameWindow()
@@ -35,7 +38,7 @@ Public Class GameTests
             Assert.Equal("ガッ", TextOf(game, "Button1"))
             Click(game, Grid.Skip(1).ToArray())
             Assert.Equal("9", TextOf(game, "Label3"))
-            Assert.All(Grid, Sub(name) Assert.Equal(Open, TextOf(game, name)))
+            AssertGridReopened(game)
         End Using
     End Sub
 
@@ -50,7 +53,7 @@ Public Class GameTests
                 Click(game, "Button5")
             Next
             Assert.Equal("27", TextOf(game, "Label3"))
-            Assert.All(Grid, Sub(name) Assert.Equal(Open, TextOf(game, name)))
+            AssertGridReopened(game)
         End Using
     End Sub
 
@@ -66,7 +69,7 @@ Public Class GameTests
             Assert.Equal("53", TextOf(game, "Label3"))
             Click(game, "Button9")
             Assert.Equal("54", TextOf(game, "Label3"))
-            Assert.All(Grid, Sub(name) Assert.Equal(Open, TextOf(game, name)))
+            AssertGridReopened(game)
         End Using
     End Sub
 
@@ -93,7 +96,7 @@ Public Class GameTests
             Assert.Equal("5ガッ   Name:Taro", TextOf(game, "Label8"))
             Assert.Equal("0", TextOf(game, "Label3"))
             Assert.Equal("200", TextOf(game, "Label5"))
-            Assert.All(Grid, Sub(name) Assert.Equal(Open, TextOf(game, name)))
+            AssertGridReopened(game)
             ScoreTo(game, 6)
             PlayOut(game, "Jiro")
             Assert.Equal("6ガッ   Name:Jiro", TextOf(game, "Label8"))
@@ -110,7 +113,7 @@ Public Class GameTests
             Assert.Equal("0", TextOf(game, "Label3"))
             Assert.Equal("200", TextOf(game, "Label5"))
             Assert.False(game.Timer1.Enabled)
-            Assert.All(Grid, Sub(name) Assert.Equal(Open, TextOf(game, name)))
+            AssertGridReopened(game)
             Assert.Equal("2ガッ   Name:Taro", TextOf(game, "Label8"))
         End Using
     End Sub

@@ -3,6 +3,11 @@
 ''' a game.
 ''' </summary>
 Friend Module Play
+    ''' <summary>
+    ''' Names of the grid's buttons, Button1 to Button9.
+    ''' </summary>
+    Friend ReadOnly Grid As String() = Enumerable.Range(1, 9).Select(Function(n) "Button" & n).ToArray()
+
     Function TextOf(game As Form, name As String) As String
         Return game.Controls(name).Text
     End Function
@@ -18,7 +23,7 @@ Friend Module Play
     ''' </summary>
     Sub ScoreTo(game As Form, target As Integer)
         Do While TextOf(game, "Label3") <> target.ToString()
-            Click(game, Enumerable.Range(1, 9).Select(Function(n) "Button" & n).First(Function(name) TextOf(game, name) <> "ガッ"))
+            Click(game, Grid.First(Function(name) TextOf(game, name) <> "ガッ"))
         Loop
     End Sub
 
