@@ -6,69 +6,69 @@ Public Class ぬるぽ叩き
     ''' <summary>
     ''' Ticks since the countdown started; the game ends when this reaches 200.
     ''' </summary>
-    Dim t
+    Dim ticks
     ''' <summary>
     ''' Current score. It only grows during a game and is set back to 0 on reset or at the end.
     ''' </summary>
-    Dim x
+    Dim score
     ''' <summary>
     ''' Lock flags for Button1 to Button9 at indices 1 to 9, where 0 means the button can still
     ''' score. Index 0 is not used.
     ''' </summary>
-    Dim b(9)
+    Dim locked(9)
     Dim i
     ''' <summary>
     ''' Round mode: 0 for normal play, 1 for the Button5 round, 2 for the round on Buttons 2, 7 and
     ''' 9.
     ''' </summary>
-    Dim v
+    Dim roundMode
     ''' <summary>
     ''' Click counts for Button2, Button7 and Button9 in round 2, at indices 1 to 3.
     ''' </summary>
-    Dim o(3)
+    Dim tripleHits(3)
     Dim j
     Dim y
     ''' <summary>
     ''' Name from the last end-of-game prompt.
     ''' </summary>
-    Dim k
+    Dim playerName
     ''' <summary>
     ''' Best score so far, kept across resets.
     ''' </summary>
-    Dim h
+    Dim highScore
     '1=だお 2=対ﾛケッ ｽの集｢｢ 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Any click starts the countdown, even a click on a locked button. The timer stays off
         ' until the first click of a game.
         Timer1.Enabled = True
-        If b(1) = 0 Then
-            x = x + 1
-            Label3.Text = x
+        If locked(1) = 0 Then
+            score = score + 1
+            Label3.Text = score
             Button1.Text = "ガッ"
-            b(1) = b(1) + 1
-            ' Every round, normal or special, adds exactly 9, so x Mod 9 = 0 means a grid was just
-            ' cleared. At 18 only Button5 reopens, at 45 only Buttons 2, 7 and 9 reopen, and at
+            locked(1) = locked(1) + 1
+            ' Every round, normal or special, adds exactly 9, so score Mod 9 = 0 means a grid was
+            ' just cleared. At 18 only Button5 reopens, at 45 only Buttons 2, 7 and 9 reopen, and at
             ' any other multiple all nine reopen. A round worth anything other than 9 would shift
             ' these triggers.
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    ' Button5 was already hit in this grid. Reopening it alone with v = 1 sends
-                    ' its next clicks to the round path in its own handler.
-                    b(5) = 0
-                    v = 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    ' Button5 was already hit in this grid. Reopening it alone with roundMode = 1
+                    ' sends its next clicks to the round path in its own handler.
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
+                ElseIf score = 5 * 9 Then
                     ' Only these three reopen; the other six stay locked through the round.
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -91,25 +91,25 @@ Public Class ぬるぽ叩き
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Timer1.Enabled = True
-        If b(2) = 0 Then
-            If v = 2 Then
-                x = x + 1
-                Label3.Text = x
+        If locked(2) = 0 Then
+            If roundMode = 2 Then
+                score = score + 1
+                Label3.Text = score
                 ' In this round Buttons 2, 7 and 9 score on every click but lock only on their
-                ' third, so the counter never passes 3. Together the three add exactly 9, taking x
-                ' from 45 to 54.
-                o(1) = o(1) + 1
-                If o(1) = 3 Then
-                    b(2) = b(2) + 1
+                ' third, so the counter never passes 3. Together the three add exactly 9, taking
+                ' score from 45 to 54.
+                tripleHits(1) = tripleHits(1) + 1
+                If tripleHits(1) = 3 Then
+                    locked(2) = locked(2) + 1
                     Button2.Text = "ガッ"
-                    ' Only the button locked last sees x = 54, so the grid reopens after the final
-                    ' one of the nine clicks, whatever the order of clicks.
-                    If x = 6 * 9 Then
-                        ' v returns to 0 before the grid reopens, so all nine handlers go back to
-                        ' normal scoring.
-                        v = 0
+                    ' Only the button locked last sees score = 54, so the grid reopens after the
+                    ' final one of the nine clicks, whatever the order of clicks.
+                    If score = 6 * 9 Then
+                        ' roundMode returns to 0 before the grid reopens, so all nine handlers go
+                        ' back to normal scoring.
+                        roundMode = 0
                         For i = 1 To 9
-                            b(i) = 0
+                            locked(i) = 0
                             Button1.Text = "（´∀｀）ぬるぽ"
                             Button2.Text = "（´∀｀）ぬるぽ"
                             Button3.Text = "（´∀｀）ぬるぽ"
@@ -126,26 +126,26 @@ Public Class ぬるぽ叩き
                 ' same click.
                 Exit Sub
             End If
-            x = x + 1
-            Label3.Text = x
+            score = score + 1
+            Label3.Text = score
             Button2.Text = "ガッ"
-            b(2) = b(2) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(2) = locked(2) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -163,27 +163,27 @@ Public Class ぬるぽ叩き
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Timer1.Enabled = True
-        If b(3) = 0 Then
-            x = x + 1
-            Label3.Text = x
+        If locked(3) = 0 Then
+            score = score + 1
+            Label3.Text = score
             Button3.Text = "ガッ"
-            b(3) = b(3) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(3) = locked(3) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -201,27 +201,27 @@ Public Class ぬるぽ叩き
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Timer1.Enabled = True
-        If b(4) = 0 Then
-            x = x + 1
-            Label3.Text = x
+        If locked(4) = 0 Then
+            score = score + 1
+            Label3.Text = score
             Button4.Text = "ガッ"
-            b(4) = b(4) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(4) = locked(4) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -239,20 +239,20 @@ Public Class ぬるぽ叩き
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Timer1.Enabled = True
-        If b(5) = 0 Then
-            If v = 1 Then
-                x = x + 1
-                Label3.Text = x
+        If locked(5) = 0 Then
+            If roundMode = 1 Then
+                score = score + 1
+                Label3.Text = score
                 ' Button5 is never locked during this round, so every click on it scores. Starting
                 ' from 18, it takes nine clicks to reach 27, which ends the round and reopens the
                 ' grid. The other eight buttons stay locked until then.
-                If x = (3 * 9) Or x = (6 * 9) Then
-                    b(5) = b(5) + 1
-                    ' v must return to 0 here, or Button5 would keep scoring without ever locking
-                    ' in the next grid.
-                    v = 0
+                If score = (3 * 9) Or score = (6 * 9) Then
+                    locked(5) = locked(5) + 1
+                    ' roundMode must return to 0 here, or Button5 would keep scoring without ever
+                    ' locking in the next grid.
+                    roundMode = 0
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -266,26 +266,26 @@ Public Class ぬるぽ叩き
                 End If
 
             Else
-                x = x + 1
-                Label3.Text = x
+                score = score + 1
+                Label3.Text = score
                 Button5.Text = "ガッ"
-                b(5) = b(5) + 1
-                If (x Mod 9) = 0 Then
-                    If x = 2 * 9 Then
-                        b(5) = 0
-                        v = 1
+                locked(5) = locked(5) + 1
+                If (score Mod 9) = 0 Then
+                    If score = 2 * 9 Then
+                        locked(5) = 0
+                        roundMode = 1
                         Button5.Text = "（＾ω＾）だお"
-                    ElseIf x = 5 * 9 Then
-                        b(2) = 0
-                        b(7) = 0
-                        b(9) = 0
-                        v = 2
+                    ElseIf score = 5 * 9 Then
+                        locked(2) = 0
+                        locked(7) = 0
+                        locked(9) = 0
+                        roundMode = 2
                         Button2.Text = " 　／■＼　  （´∀｀）"
                         Button7.Text = " 　／■＼　  （´∀｀）"
                         Button9.Text = " 　／■＼　  （´∀｀）"
                     Else
                         For i = 1 To 9
-                            b(i) = 0
+                            locked(i) = 0
                             Button1.Text = "（´∀｀）ぬるぽ"
                             Button2.Text = "（´∀｀）ぬるぽ"
                             Button3.Text = "（´∀｀）ぬるぽ"
@@ -304,27 +304,27 @@ Public Class ぬるぽ叩き
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Timer1.Enabled = True
-        If b(6) = 0 Then
-            x = x + 1
-            Label3.Text = x
+        If locked(6) = 0 Then
+            score = score + 1
+            Label3.Text = score
             Button6.Text = "ガッ"
-            b(6) = b(6) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(6) = locked(6) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -342,18 +342,18 @@ Public Class ぬるぽ叩き
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Timer1.Enabled = True
-        If b(7) = 0 Then
-            If v = 2 Then
-                x = x + 1
-                Label3.Text = x
-                o(2) = o(2) + 1
-                If o(2) = 3 Then
-                    b(7) = b(7) + 1
+        If locked(7) = 0 Then
+            If roundMode = 2 Then
+                score = score + 1
+                Label3.Text = score
+                tripleHits(2) = tripleHits(2) + 1
+                If tripleHits(2) = 3 Then
+                    locked(7) = locked(7) + 1
                     Button7.Text = "ガッ"
-                    If x = 6 * 9 Then
-                        v = 0
+                    If score = 6 * 9 Then
+                        roundMode = 0
                         For i = 1 To 9
-                            b(i) = 0
+                            locked(i) = 0
                             Button1.Text = "（´∀｀）ぬるぽ"
                             Button2.Text = "（´∀｀）ぬるぽ"
                             Button3.Text = "（´∀｀）ぬるぽ"
@@ -368,26 +368,26 @@ Public Class ぬるぽ叩き
                 End If
                 Exit Sub
             End If
-            x = x + 1
-            Label3.Text = x
+            score = score + 1
+            Label3.Text = score
             Button7.Text = "ガッ"
-            b(7) = b(7) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(7) = locked(7) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -405,27 +405,27 @@ Public Class ぬるぽ叩き
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Timer1.Enabled = True
-        If b(8) = 0 Then
-            x = x + 1
-            Label3.Text = x
+        If locked(8) = 0 Then
+            score = score + 1
+            Label3.Text = score
             Button8.Text = "ガッ"
-            b(8) = b(8) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(8) = locked(8) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -443,18 +443,18 @@ Public Class ぬるぽ叩き
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Timer1.Enabled = True
-        If b(9) = 0 Then
-            If v = 2 Then
-                x = x + 1
-                Label3.Text = x
-                o(3) = o(3) + 1
-                If o(3) = 3 Then
-                    b(9) = b(9) + 1
+        If locked(9) = 0 Then
+            If roundMode = 2 Then
+                score = score + 1
+                Label3.Text = score
+                tripleHits(3) = tripleHits(3) + 1
+                If tripleHits(3) = 3 Then
+                    locked(9) = locked(9) + 1
                     Button9.Text = "ガッ"
-                    If x = 6 * 9 Then
-                        v = 0
+                    If score = 6 * 9 Then
+                        roundMode = 0
                         For i = 1 To 9
-                            b(i) = 0
+                            locked(i) = 0
                             Button1.Text = "（´∀｀）ぬるぽ"
                             Button2.Text = "（´∀｀）ぬるぽ"
                             Button3.Text = "（´∀｀）ぬるぽ"
@@ -469,26 +469,26 @@ Public Class ぬるぽ叩き
                 End If
                 Exit Sub
             End If
-            x = x + 1
-            Label3.Text = x
+            score = score + 1
+            Label3.Text = score
             Button9.Text = "ガッ"
-            b(9) = b(9) + 1
-            If (x Mod 9) = 0 Then
-                If x = 2 * 9 Then
-                    b(5) = 0
-                    v = 1
+            locked(9) = locked(9) + 1
+            If (score Mod 9) = 0 Then
+                If score = 2 * 9 Then
+                    locked(5) = 0
+                    roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf x = 5 * 9 Then
-                    b(2) = 0
-                    b(7) = 0
-                    b(9) = 0
-                    v = 2
+                ElseIf score = 5 * 9 Then
+                    locked(2) = 0
+                    locked(7) = 0
+                    locked(9) = 0
+                    roundMode = 2
                     Button2.Text = " 　／■＼　  （´∀｀）"
                     Button7.Text = " 　／■＼　  （´∀｀）"
                     Button9.Text = " 　／■＼　  （´∀｀）"
                 Else
                     For i = 1 To 9
-                        b(i) = 0
+                        locked(i) = 0
                         Button1.Text = "（´∀｀）ぬるぽ"
                         Button2.Text = "（´∀｀）ぬるぽ"
                         Button3.Text = "（´∀｀）ぬるぽ"
@@ -506,11 +506,11 @@ Public Class ぬるぽ叩き
 
     ''' <summary>
     ''' Resets a game in progress: grid, score, countdown, round mode and the triple-hit counters.
-    ''' The high score in h and Label8 is kept.
+    ''' The high score in highScore and Label8 is kept.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         For i = 1 To 9
-            b(i) = 0
+            locked(i) = 0
             Button1.Text = "（´∀｀）ぬるぽ"
             Button2.Text = "（´∀｀）ぬるぽ"
             Button3.Text = "（´∀｀）ぬるぽ"
@@ -521,80 +521,80 @@ Public Class ぬるぽ叩き
             Button8.Text = "（´∀｀）ぬるぽ"
             Button9.Text = "（´∀｀）ぬるぽ"
         Next
-        x = 0
-        Label3.Text = x
+        score = 0
+        Label3.Text = score
         Timer1.Enabled = False
-        t = 0
+        ticks = 0
         Label5.Text = "200"
         i = 0
-        ' Clearing v and o matters when the reset comes during a special round. Otherwise the next
-        ' game would start inside that round, or Buttons 2, 7 and 9 would lock after fewer than
-        ' three clicks.
-        v = 0
+        ' Clearing roundMode and tripleHits matters when the reset comes during a special round.
+        ' Otherwise the next game would start inside that round, or Buttons 2, 7 and 9 would lock
+        ' after fewer than three clicks.
+        roundMode = 0
         For i = 1 To 3
-            o(i) = 0
+            tripleHits(i) = 0
         Next
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Interval is not set, so the Timer default of 100 ms makes the 200 ticks about 20
         ' seconds. Label5 shows the ticks left.
-        t = t + 1
-        Label5.Text = 200 - t
+        ticks = ticks + 1
+        Label5.Text = 200 - ticks
         ' The end is tested by equality, so the timer is stopped before the modal prompt opens. A
-        ' tick that carried t past 200 would never end the game.
-        If t = 200 Then
+        ' tick that carried ticks past 200 would never end the game.
+        If ticks = 200 Then
             Timer1.Enabled = False
             ' Ranks are bands of ten from 70 up: below 70, 70 to 79, 80 to 89, 90 to 99, 100 to
             ' 109, and 110 or more. Exactly one band matches any score; for example, 85 gets the
             ' third message.
-            If x < (7 * 10) Then
-                k = InputBox("あなたのガッは" & x & "ガッですた。　　　　　　　　　　　　　 ランク的には負け犬のウンコです。　　　　　　　　　　　名前を残すなら適当に入力しといて下さい。")
+            If score < (7 * 10) Then
+                playerName = InputBox("あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　　 ランク的には負け犬のウンコです。　　　　　　　　　　　名前を残すなら適当に入力しといて下さい。")
                 ' Only a strictly higher score replaces the record, so a tie keeps the earlier
                 ' name. Cancelling the prompt gives an empty name, and the score is still
                 ' recorded.
-                If (x > h) Then
-                    Label8.Text = x & "ガッ" & "   Name:" & k
-                    h = x
+                If (score > highScore) Then
+                    Label8.Text = score & "ガッ" & "   Name:" & playerName
+                    highScore = score
                 End If
             End If
-            If (x >= (7 * 10)) And (x < (8 * 10)) Then
-                k = InputBox("あなたのガッは" & x & "ガッですた。　　　　　　　　　　　　   ランク的には勝ち犬のウンコです。　　　　　　　　　　　とりあえず名前でも入力してください。")
-                If (x > h) Then
-                    Label8.Text = x & "ガッ" & "   Name:" & k
-                    h = x
+            If (score >= (7 * 10)) And (score < (8 * 10)) Then
+                playerName = InputBox("あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　   ランク的には勝ち犬のウンコです。　　　　　　　　　　　とりあえず名前でも入力してください。")
+                If (score > highScore) Then
+                    Label8.Text = score & "ガッ" & "   Name:" & playerName
+                    highScore = score
                 End If
             End If
-            If (x >= (8 * 10)) And (x < (9 * 10)) Then
-                k = InputBox(" あなたのガッは" & x & "ガッですた。　　　　　　　　　　　　  ランク的には凡人のウンコです。　　　　　　　　　　　　一応、名前を入力しておいて下さい。")
-                If (x > h) Then
-                    Label8.Text = x & "ガッ" & "   Name:" & k
-                    h = x
+            If (score >= (8 * 10)) And (score < (9 * 10)) Then
+                playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  ランク的には凡人のウンコです。　　　　　　　　　　　　一応、名前を入力しておいて下さい。")
+                If (score > highScore) Then
+                    Label8.Text = score & "ガッ" & "   Name:" & playerName
+                    highScore = score
                 End If
             End If
-            If (x >= (9 * 10)) And (x < (10 * 10)) Then
-                k = InputBox(" あなたのガッは" & x & "ガッですた。　　　　　　　　　　　　  ランク的には達人のウンコです。　　　　　　　　　　　 なかなかやりますね。名前を残しては如何ですか？")
-                If (x > h) Then
-                    Label8.Text = x & "ガッ" & "   Name:" & k
-                    h = x
+            If (score >= (9 * 10)) And (score < (10 * 10)) Then
+                playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  ランク的には達人のウンコです。　　　　　　　　　　　 なかなかやりますね。名前を残しては如何ですか？")
+                If (score > highScore) Then
+                    Label8.Text = score & "ガッ" & "   Name:" & playerName
+                    highScore = score
                 End If
             End If
-            If (x >= (10 * 10)) And (x < (11 * 10)) Then
-                k = InputBox(" あなたのガッは" & x & "ガッですた。　　　　　　　　　　　　  ランク的には神のウンコです。　　　　　　　　　　　　   素晴らしい！！ 是非とも名前を教えて下さい！！")
-                If (x > h) Then
-                    Label8.Text = x & "ガッ" & "   Name:" & k
-                    h = x
+            If (score >= (10 * 10)) And (score < (11 * 10)) Then
+                playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  ランク的には神のウンコです。　　　　　　　　　　　　   素晴らしい！！ 是非とも名前を教えて下さい！！")
+                If (score > highScore) Then
+                    Label8.Text = score & "ガッ" & "   Name:" & playerName
+                    highScore = score
                 End If
             End If
-            If (x >= (11 * 10)) Then
-                k = InputBox(" あなたのガッは" & x & "ガッですた。　　　　　　　　　　　　  なにこの……………なに？　　　　　　　　　　　　　　   貴方はえーっと…、何という種族なんですか？")
-                If (x > h) Then
-                    Label8.Text = x & "ガッ" & "   Name:" & k
-                    h = x
+            If (score >= (11 * 10)) Then
+                playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  なにこの……………なに？　　　　　　　　　　　　　　   貴方はえーっと…、何という種族なんですか？")
+                If (score > highScore) Then
+                    Label8.Text = score & "ガッ" & "   Name:" & playerName
+                    highScore = score
                 End If
             End If
             For i = 1 To 9
-                b(i) = 0
+                locked(i) = 0
                 Button1.Text = "（´∀｀）ぬるぽ"
                 Button2.Text = "（´∀｀）ぬるぽ"
                 Button3.Text = "（´∀｀）ぬるぽ"
@@ -605,18 +605,18 @@ Public Class ぬるぽ叩き
                 Button8.Text = "（´∀｀）ぬるぽ"
                 Button9.Text = "（´∀｀）ぬるぽ"
             Next
-            ' This is the same reset as Button10. h and Label8 survive, so the best score carries
-            ' over to the next game.
-            x = 0
-            Label3.Text = x
-            t = 0
+            ' This is the same reset as Button10. highScore and Label8 survive, so the best score
+            ' carries over to the next game.
+            score = 0
+            Label3.Text = score
+            ticks = 0
             Label5.Text = "200"
             i = 0
-            v = 0
-            ' The o counters are cleared only here and in Button10, which is enough because round
-            ' 2 starts only at x = 45, once per game.
+            roundMode = 0
+            ' The tripleHits counters are cleared only here and in Button10, which is enough because
+            ' round 2 starts only at score = 45, once per game.
             For i = 1 To 3
-                o(i) = 0
+                tripleHits(i) = 0
             Next
         End If
     End Sub
