@@ -51,13 +51,13 @@ Public Class ぬるぽ叩き
             ' any other multiple all nine reopen. A round worth anything other than 9 would shift
             ' these triggers.
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     ' Button5 was already hit in this grid. Reopening it alone with roundMode = 1
                     ' sends its next clicks to the round path in its own handler.
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     ' Only these three reopen; the other six stay locked through the round.
                     locked(2) = 0
                     locked(7) = 0
@@ -104,7 +104,7 @@ Public Class ぬるぽ叩き
                     Button2.Text = "ガッ"
                     ' Only the button locked last sees score = 54, so the grid reopens after the
                     ' final one of the nine clicks, whatever the order of clicks.
-                    If score = 6 * 9 Then
+                    If score = 54 Then
                         ' roundMode returns to 0 before the grid reopens, so all nine handlers go
                         ' back to normal scoring.
                         roundMode = 0
@@ -131,11 +131,11 @@ Public Class ぬるぽ叩き
             Button2.Text = "ガッ"
             locked(2) = locked(2) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -169,11 +169,11 @@ Public Class ぬるぽ叩き
             Button3.Text = "ガッ"
             locked(3) = locked(3) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -207,11 +207,11 @@ Public Class ぬるぽ叩き
             Button4.Text = "ガッ"
             locked(4) = locked(4) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -246,7 +246,7 @@ Public Class ぬるぽ叩き
                 ' Button5 is never locked during this round, so every click on it scores. Starting
                 ' from 18, it takes nine clicks to reach 27, which ends the round and reopens the
                 ' grid. The other eight buttons stay locked until then.
-                If score = (3 * 9) Or score = (6 * 9) Then
+                If score = 27 Or score = 54 Then
                     locked(5) = locked(5) + 1
                     ' roundMode must return to 0 here, or Button5 would keep scoring without ever
                     ' locking in the next grid.
@@ -271,11 +271,11 @@ Public Class ぬるぽ叩き
                 Button5.Text = "ガッ"
                 locked(5) = locked(5) + 1
                 If (score Mod 9) = 0 Then
-                    If score = 2 * 9 Then
+                    If score = 18 Then
                         locked(5) = 0
                         roundMode = 1
                         Button5.Text = "（＾ω＾）だお"
-                    ElseIf score = 5 * 9 Then
+                    ElseIf score = 45 Then
                         locked(2) = 0
                         locked(7) = 0
                         locked(9) = 0
@@ -310,11 +310,11 @@ Public Class ぬるぽ叩き
             Button6.Text = "ガッ"
             locked(6) = locked(6) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -350,7 +350,7 @@ Public Class ぬるぽ叩き
                 If tripleHits(2) = 3 Then
                     locked(7) = locked(7) + 1
                     Button7.Text = "ガッ"
-                    If score = 6 * 9 Then
+                    If score = 54 Then
                         roundMode = 0
                         For i = 1 To 9
                             locked(i) = 0
@@ -373,11 +373,11 @@ Public Class ぬるぽ叩き
             Button7.Text = "ガッ"
             locked(7) = locked(7) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -411,11 +411,11 @@ Public Class ぬるぽ叩き
             Button8.Text = "ガッ"
             locked(8) = locked(8) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -451,7 +451,7 @@ Public Class ぬるぽ叩き
                 If tripleHits(3) = 3 Then
                     locked(9) = locked(9) + 1
                     Button9.Text = "ガッ"
-                    If score = 6 * 9 Then
+                    If score = 54 Then
                         roundMode = 0
                         For i = 1 To 9
                             locked(i) = 0
@@ -474,11 +474,11 @@ Public Class ぬるぽ叩き
             Button9.Text = "ガッ"
             locked(9) = locked(9) + 1
             If (score Mod 9) = 0 Then
-                If score = 2 * 9 Then
+                If score = 18 Then
                     locked(5) = 0
                     roundMode = 1
                     Button5.Text = "（＾ω＾）だお"
-                ElseIf score = 5 * 9 Then
+                ElseIf score = 45 Then
                     locked(2) = 0
                     locked(7) = 0
                     locked(9) = 0
@@ -548,7 +548,7 @@ Public Class ぬるぽ叩き
             ' Ranks are bands of ten from 70 up: below 70, 70 to 79, 80 to 89, 90 to 99, 100 to
             ' 109, and 110 or more. Exactly one band matches any score; for example, 85 gets the
             ' third message.
-            If score < (7 * 10) Then
+            If score < 70 Then
                 playerName = InputBox("あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　　 ランク的には負け犬のウンコです。　　　　　　　　　　　名前を残すなら適当に入力しといて下さい。")
                 ' Only a strictly higher score replaces the record, so a tie keeps the earlier
                 ' name. Cancelling the prompt gives an empty name, and the score is still
@@ -558,35 +558,35 @@ Public Class ぬるぽ叩き
                     highScore = score
                 End If
             End If
-            If (score >= (7 * 10)) And (score < (8 * 10)) Then
+            If (score >= 70) And (score < 80) Then
                 playerName = InputBox("あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　   ランク的には勝ち犬のウンコです。　　　　　　　　　　　とりあえず名前でも入力してください。")
                 If (score > highScore) Then
                     Label8.Text = score & "ガッ" & "   Name:" & playerName
                     highScore = score
                 End If
             End If
-            If (score >= (8 * 10)) And (score < (9 * 10)) Then
+            If (score >= 80) And (score < 90) Then
                 playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  ランク的には凡人のウンコです。　　　　　　　　　　　　一応、名前を入力しておいて下さい。")
                 If (score > highScore) Then
                     Label8.Text = score & "ガッ" & "   Name:" & playerName
                     highScore = score
                 End If
             End If
-            If (score >= (9 * 10)) And (score < (10 * 10)) Then
+            If (score >= 90) And (score < 100) Then
                 playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  ランク的には達人のウンコです。　　　　　　　　　　　 なかなかやりますね。名前を残しては如何ですか？")
                 If (score > highScore) Then
                     Label8.Text = score & "ガッ" & "   Name:" & playerName
                     highScore = score
                 End If
             End If
-            If (score >= (10 * 10)) And (score < (11 * 10)) Then
+            If (score >= 100) And (score < 110) Then
                 playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  ランク的には神のウンコです。　　　　　　　　　　　　   素晴らしい！！ 是非とも名前を教えて下さい！！")
                 If (score > highScore) Then
                     Label8.Text = score & "ガッ" & "   Name:" & playerName
                     highScore = score
                 End If
             End If
-            If (score >= (11 * 10)) Then
+            If (score >= 110) Then
                 playerName = InputBox(" あなたのガッは" & score & "ガッですた。　　　　　　　　　　　　  なにこの……………なに？　　　　　　　　　　　　　　   貴方はえーっと…、何という種族なんですか？")
                 If (score > highScore) Then
                     Label8.Text = score & "ガッ" & "   Name:" & playerName
