@@ -37,7 +37,7 @@ Public Class ぬるぽ叩き
     ''' </summary>
     Dim highScore
     '1=だお 2=対ﾛケッ ｽの集｢｢ 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Any click starts the countdown, even a click on a locked button. The timer stays off
         ' until the first click of a game.
         Timer1.Enabled = True
